@@ -1,0 +1,4 @@
+Partial Class Setup
+    Inherits System.Windows.Forms.Form
+
+End Class
