@@ -261,12 +261,194 @@ Partial Public Class Setup
 
     End Sub
 
+    ''' <summary>
+    ''' Fills every field that btnOk_Click saves from its setting, so that the dialog opens with
+    ''' what was saved last.
+    ''' </summary>
+    Private Sub Setup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        textBoxFEUsername.Text = My.Settings.FEUsername
+        textBoxFEPassword.Text = My.Settings.FEPassword
+        textBoxDatabaseInstance.Text = My.Settings.DatabaseInstance
+        textBoxDatabase.Text = My.Settings.Database
+        textBoxDeduct01.Text = My.Settings.Deduct01
+        textboxDeduct02.Text = My.Settings.Deduct02
+        textBoxDeduct03.Text = My.Settings.Deduct03
+        textBoxDeduct04.Text = My.Settings.Deduct04
+        textBoxDeduct05.Text = My.Settings.Deduct05
+        textBoxDeduct06.Text = My.Settings.Deduct06
+        textBoxDeduct07.Text = My.Settings.Deduct07
+        textBoxDeduct08.Text = My.Settings.Deduct08
+        textBoxDeduct09.Text = My.Settings.Deduct09
+        textBoxDeduct10.Text = My.Settings.Deduct10
+        textboxDeduct11.Text = My.Settings.Deduct11
+        textBoxDeduct12.Text = My.Settings.Deduct12
+        textBoxDeduct13.Text = My.Settings.Deduct13
+        textBoxDeduct14.Text = My.Settings.Deduct14
+        textBoxDeduct15.Text = My.Settings.Deduct15
+        textBoxDeduct16.Text = My.Settings.Deduct16
+        textBoxDeduct17.Text = My.Settings.Deduct17
+        textBoxDeduct18.Text = My.Settings.Deduct18
+        textBoxDeduct19.Text = My.Settings.Deduct19
+        textBoxDeduct20.Text = My.Settings.Deduct20
+        textBoxDeduct21.Text = My.Settings.Deduct21
+        textBoxDeduct22.Text = My.Settings.Deduct22
+        textBoxDeduct23.Text = My.Settings.Deduct23
+        textBoxDeduct24.Text = My.Settings.Deduct24
+        textBoxDeduct25.Text = My.Settings.Deduct25
+        textBoxDeduct26.Text = My.Settings.Deduct26
+        textBoxDeduct27.Text = My.Settings.Deduct27
+        textBoxDeduct28.Text = My.Settings.Deduct28
+        textBoxDeduct29.Text = My.Settings.Deduct29
+        textBoxDeduct30.Text = My.Settings.Deduct30
+        textBoxDeduct31.Text = My.Settings.Deduct31
+        textBoxDeduct32.Text = My.Settings.Deduct32
+        textBoxDeduct33.Text = My.Settings.Deduct33
+        textBoxDeduct34.Text = My.Settings.Deduct34
+        textBoxDeduct35.Text = My.Settings.Deduct35
+        textBoxDeduct36.Text = My.Settings.Deduct36
+        textBoxDeduct37.Text = My.Settings.Deduct37
+        textBoxDeduct38.Text = My.Settings.Deduct38
+        textBoxDeduct39.Text = My.Settings.Deduct39
+        textBoxDeduct40.Text = My.Settings.Deduct40
+        cmbAttr01.Text = My.Settings.Attr01
+        cmbAttr02.Text = My.Settings.Attr02
+        cmbAttr03.Text = My.Settings.Attr03
+        cmbAttr04.Text = My.Settings.Attr04
+        cmbAttr05.Text = My.Settings.Attr05
+        cmbAttr06.Text = My.Settings.Attr06
+        cmbAttr07.Text = My.Settings.Attr07
+        cmbAttr08.Text = My.Settings.Attr08
+        cmbAttr09.Text = My.Settings.Attr09
+        cmbAttr10.Text = My.Settings.Attr10
+        cmbAttr11.Text = My.Settings.Attr11
+        cmbAttr12.Text = My.Settings.Attr12
+        cmbAttr13.Text = My.Settings.Attr13
+        cmbAttr14.Text = My.Settings.Attr14
+        cmbAttr15.Text = My.Settings.Attr15
+        cmbAttr16.Text = My.Settings.Attr16
+        cmbAttr17.Text = My.Settings.Attr17
+        cmbAttr18.Text = My.Settings.Attr18
+        cmbAttr19.Text = My.Settings.Attr19
+        cmbAttr20.Text = My.Settings.Attr20
+        cmbAttr21.Text = My.Settings.Attr21
+        cmbAttr22.Text = My.Settings.Attr22
+        cmbAttr23.Text = My.Settings.Attr23
+        cmbAttr24.Text = My.Settings.Attr24
+        cmbAttr25.Text = My.Settings.Attr25
+        cmbAttr26.Text = My.Settings.Attr26
+        cmbAttr27.Text = My.Settings.Attr27
+        cmbAttr28.Text = My.Settings.Attr28
+        cmbAttr29.Text = My.Settings.Attr29
+        cmbAttr30.Text = My.Settings.Attr30
+        cmbAttr31.Text = My.Settings.Attr31
+        cmbAttr32.Text = My.Settings.Attr32
+        cmbAttr33.Text = My.Settings.Attr33
+        cmbAttr34.Text = My.Settings.Attr34
+        cmbAttr35.Text = My.Settings.Attr35
+        cmbAttr36.Text = My.Settings.Attr36
+        cmbAttr37.Text = My.Settings.Attr37
+        cmbAttr38.Text = My.Settings.Attr38
+        cmbAttr39.Text = My.Settings.Attr39
+        cmbAttr40.Text = My.Settings.Attr40
+        textBoxEmployerID.Text = My.Settings.IMRFEmployerID
+        textBoxSL03OT01.Text = My.Settings.SL03OT01
+        textBoxSL03OT02.Text = My.Settings.SL03OT02
+        textBoxSL03OT03.Text = My.Settings.SL03OT03
+        textBoxSL03OT04.Text = My.Settings.SL03OT04
+        textBoxSL03OT05.Text = My.Settings.SL03OT05
+        textBoxSL03OT06.Text = My.Settings.SL03OT06
+        textBoxSL03OT07.Text = My.Settings.SL03OT07
+        textBoxSL03OT08.Text = My.Settings.SL03OT08
+        textBoxSL03OT09.Text = My.Settings.SL03OT09
+        textBoxSL03OT10.Text = My.Settings.SL03OT10
+        textBoxEXCLPAY01.Text = My.Settings.EXCLPAY01
+        textBoxEXCLPAY02.Text = My.Settings.EXCLPAY02
+        textBoxEXCLPAY03.Text = My.Settings.EXCLPAY03
+        textBoxEXCLPAY04.Text = My.Settings.EXCLPAY04
+        textBoxEXCLPAY05.Text = My.Settings.EXCLPAY05
+        textBoxEXCLPAY06.Text = My.Settings.EXCLPAY06
+        textBoxEXCLPAY07.Text = My.Settings.EXCLPAY07
+        textBoxEXCLPAY08.Text = My.Settings.EXCLPAY08
+        textBoxEXCLPAY09.Text = My.Settings.EXCLPAY09
+        textBoxEXCLPAY10.Text = My.Settings.EXCLPAY10
+        textBoxDatabaseNo.Text = CStr(My.Settings.DatabaseNo)
+        textSQLUserName.Text = My.Settings.SQLUserName
+        textSQLPassword.Text = My.Settings.SQLUserPassword
+        checkUseSQLAuthentication.Checked = My.Settings.chkUseSQLAuthentication
+    End Sub
+
+    ''' <summary>The SQL login boxes and their labels show while SQL authentication is checked.</summary>
+    Private Sub checkUseSQLAuthentication_CheckedChanged(sender As Object, e As EventArgs) Handles checkUseSQLAuthentication.CheckedChanged
+        labSQLAuthentication.Visible = checkUseSQLAuthentication.Checked
+        textSQLUserName.Visible = checkUseSQLAuthentication.Checked
+        labSQLPassword.Visible = checkUseSQLAuthentication.Checked
+        textSQLPassword.Visible = checkUseSQLAuthentication.Checked
+    End Sub
+
+    ''' <summary>Calls the FE API's Init, as Form1 does, with the login and database number typed here.</summary>
+    Private Sub btnTestFE_Click(sender As Object, e As EventArgs) Handles btnTestFE.Click
+        Dim oFE As New AFNDotNetAPI.FE_API
+
+        Try
+            If oFE.Init("API_KEY_PLACEHOLDER", textBoxFEUsername.Text, textBoxFEPassword.Text, CInt(textBoxDatabaseNo.Text), "", AFNDotNetAPI.AppMode.amStandalone) Then
+                MessageBox.Show("FE Connection succeeded.")
+            Else
+                MessageBox.Show("FE Connection failed.")
+            End If
+        Catch ex As Exception
+            MessageBox.Show("FE Connection failed." & vbNewLine & ex.Message)
+        End Try
+
+    End Sub
+
+    ''' <summary>Opens and closes a connection with the connection string that Form1 builds, from the values typed here.</summary>
+    Private Sub btnTestSQL_Click(sender As Object, e As EventArgs) Handles btnTestSQL.Click
+        Dim s_ConnectString As String
+        Dim oSQLConnection As System.Data.SqlClient.SqlConnection
+
+        If checkUseSQLAuthentication.Checked = False Then
+            s_ConnectString = "Initial Catalog=" & textBoxDatabase.Text & ";" & "Data Source=" & textBoxDatabaseInstance.Text & ";" & "Integrated Security=SSPI;Connection Timeout=75;"
+        Else
+            s_ConnectString = "Initial Catalog=" & textBoxDatabase.Text & ";" & "Data Source=" & textBoxDatabaseInstance.Text & ";" & "Uid=" & textSQLUserName.Text & ";" & "Pwd=" & textSQLPassword.Text & "; " & "Connection Timeout=75;"
+        End If
+
+        Try
+            oSQLConnection = New System.Data.SqlClient.SqlConnection(s_ConnectString)
+            oSQLConnection.Open()
+            oSQLConnection.Close()
+            MessageBox.Show("SQL Database Connection succeeded.")
+        Catch ex As Exception
+            MessageBox.Show("SQL Database Connection failed." & vbNewLine & ex.Message)
+        End Try
+
+    End Sub
+
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' This handler writes no settings; it only closes the form.
         Me.Close()
     End Sub
 
     Private Sub textboxDeduct02_TextChanged(sender As Object, e As EventArgs) Handles textboxDeduct02.TextChanged
+
+    End Sub
+
+    Private Sub textBoxDeduct19_TextChanged(sender As Object, e As EventArgs) Handles textBoxDeduct19.TextChanged
+
+    End Sub
+
+    Private Sub textBoxDeduct22_TextChanged(sender As Object, e As EventArgs) Handles textBoxDeduct22.TextChanged
+
+    End Sub
+
+    Private Sub textBoxDeduct25_TextChanged(sender As Object, e As EventArgs) Handles textBoxDeduct25.TextChanged
+
+    End Sub
+
+    Private Sub textBoxSL03OT07_TextChanged(sender As Object, e As EventArgs) Handles textBoxSL03OT07.TextChanged
+
+    End Sub
+
+    Private Sub textBoxSL03OT09_TextChanged(sender As Object, e As EventArgs) Handles textBoxSL03OT09.TextChanged
 
     End Sub
 End Class
