@@ -19,13 +19,9 @@ Public Class JobTests
 
     <Fact>
     Public Sub GetIMRFDataWritesTheMonthsCsvAndFiling()
-        UnusedAttrsNone()
-        Settings.IMRFEmployerID = "012345"
-        Settings.Deduct01 = "IMRF"
-        Settings.Attr01 = "RG01"
+        ReportSettings()
         Settings.Deduct02 = "VOL"
         Settings.Attr02 = "ECO1"
-        Settings.SL03OT01 = "OT"
         FEEmployees("A001,111-22-3333", "B002,444556666")
         Dim db As New Payroll(Folder)
         db.Pay("A001", "2020-12-01", 2000, "IMRF", 3, 145, "VOL", 3, 40, "REG", 2, 2000)

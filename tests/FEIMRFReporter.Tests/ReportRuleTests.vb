@@ -5,11 +5,7 @@ Public Class ReportRuleTests
     Private ReadOnly db As Payroll
 
     Public Sub New()
-        UnusedAttrsNone()
-        Settings.IMRFEmployerID = "012345"
-        Settings.Deduct01 = "IMRF"
-        Settings.Attr01 = "RG01"
-        Settings.SL03OT01 = "OT"
+        ReportSettings()
         Settings.EXCLPAY01 = "BONUS"
         db = New Payroll(Folder)
     End Sub

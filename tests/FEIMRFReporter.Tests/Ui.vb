@@ -24,11 +24,18 @@ Public MustInherit Class UiTest
         Main.Show()
     End Sub
 
-    ''' <summary>The report needs Attr NONE on unused slots, and slots 21 to 40 start blank.</summary>
-    Protected Sub UnusedAttrsNone()
+    ''' <summary>
+    ''' Settings that the report runs with: deduction IMRF on plan RG01, overtime item OT, and Attr
+    ''' NONE on the unused slots 21 to 40, which start blank.
+    ''' </summary>
+    Protected Sub ReportSettings()
         For i = 21 To 40
             Settings("Attr" & i) = "NONE"
         Next
+        Settings.IMRFEmployerID = "012345"
+        Settings.Deduct01 = "IMRF"
+        Settings.Attr01 = "RG01"
+        Settings.SL03OT01 = "OT"
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
