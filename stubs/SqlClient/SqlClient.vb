@@ -18,9 +18,11 @@ Namespace System.Data.SqlClient
         Public Sub Open()
             Dim oBuilder As New Common.DbConnectionStringBuilder()
             oBuilder.ConnectionString = s_ConnectionString
-            Dim s_File As String = IO.Path.Combine(CStr(oBuilder("Data Source")), CStr(oBuilder("Initial Catalog")))
+            Dim s_Folder As String = CStr(oBuilder("Data Source"))
+            Dim s_Database As String = CStr(oBuilder("Initial Catalog"))
+            Dim s_File As String = IO.Path.Combine(s_Folder, s_Database)
             If Not IO.File.Exists(s_File) Then
-                Throw New InvalidOperationException("Cannot open database """ & CStr(oBuilder("Initial Catalog")) & """ on """ & CStr(oBuilder("Data Source")) & """: no such database.")
+                Throw New InvalidOperationException("Cannot open database """ & s_Database & """ on """ & s_Folder & """: no such database.")
             End If
             o_Connection = New SqliteConnection("Data Source=" & s_File)
             o_Connection.Open()

@@ -1,6 +1,3 @@
-Imports Mono.Data.Sqlite
-Imports NPOI.HSSF.UserModel
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
