@@ -7,8 +7,8 @@ Imports System.Data.SqlClient
 Public Class Form1
 	''' <summary>
 	''' Keyed by the FE user-defined employee ID and shared by both buttons. The FE button fills it,
-	''' and the report adds plan codes and totals onto the same objects. Totals and plan codes are
-	''' only reset by loading again through the FE button.
+	''' and the report adds plan codes and totals onto the same objects, clearing those of an
+	''' earlier report run first.
 	''' </summary>
 	Dim ht As New Hashtable
 
@@ -25,6 +25,7 @@ Public Class Form1
 		Dim s_emp_id As String
 		Dim s_emp_ssn As String
 		Dim oIMRFEmp As cIMRFEmployee
+		Dim b_Initialized As Boolean
 
 		oFE = New AFNDotNetAPI.FE_API
 		oEmp = New PYDotNetAPI.CPYEmployee
@@ -37,7 +38,7 @@ Public Class Form1
 		toolStripStatusLabel.Text = "Connecting with FE API."
 
 		Try
-			oFE.Init("API_KEY_PLACEHOLDER", My.Settings.FEUsername, My.Settings.FEPassword, My.Settings.DatabaseNo, "", AFNDotNetAPI.AppMode.amStandalone)
+			b_Initialized = oFE.Init("API_KEY_PLACEHOLDER", My.Settings.FEUsername, My.Settings.FEPassword, My.Settings.DatabaseNo, "", AFNDotNetAPI.AppMode.amStandalone)
 		Catch ex As Exception
 
 			MessageBox.Show("FE Connection failed." & vbNewLine & ex.Message)
@@ -47,16 +48,14 @@ Public Class Form1
 		Dim record_count As Integer
 		Dim empcnt As Integer
 
-		' Connect with API and retrieve employee object.
-		If oFE.Init("API_KEY_PLACEHOLDER", My.Settings.FEUsername, My.Settings.FEPassword, My.Settings.DatabaseNo, "", AFNDotNetAPI.AppMode.amStandalone) Then
+		' Retrieve the employees through the session that the Init above opened.
+		If b_Initialized Then
 
 			statusMain.Text = "API Initialized."
 
 			' Initialize employees collection object
 			oEmps.Init(oFE.SessionContext, True)
 
-			' Clearing here is what resets the plan codes and totals left by an earlier report
-			' run.
 			ht.Clear()
 
 			empcnt = 0
@@ -1644,6 +1643,8 @@ Public Class Form1
 			' The CSV was already emptied by the writability check, so it stays empty when no rows
 			' match.
 			MessageBox.Show("No data matched date criteria.")
+			oSQLReader.Close()
+			oSQLConnection.Close()
 			Exit Sub
 		End If
 
@@ -1651,6 +1652,19 @@ Public Class Form1
 		oEmpFile = My.Computer.FileSystem.OpenTextFileWriter(s_OutputFolder & "\" & s_CheckFile, False)
 		' The header order must match the 15 values written for each row below.
 		oEmpFile.WriteLine(String.Format("{0},{1},{2},{3},{4},{5},{6},{7},{8},{9},{10},{11},{12},{13},{14}", "employer_nbr", "report_month", "report_year", "emp_id", "member_ssn", "member_name", "member_gender", "calculation_id", "periodend_date", "pay_date", "gross_pay", "record_type", "comp_type", "plan_code", "m_amount"))
+
+		' Clear the plan codes and totals that an earlier report run left on the loaded employees.
+		For Each oEmp In ht.Values
+			oEmp.s_plan_code01 = Nothing
+			oEmp.s_plan_code02 = Nothing
+			oEmp.s_plan_code03 = Nothing
+			oEmp.s_plan_code04 = Nothing
+			oEmp.m_basis = 0
+			oEmp.m_deduction01 = 0
+			oEmp.m_deduction02 = 0
+			oEmp.m_deduction03 = 0
+			oEmp.m_deduction04 = 0
+		Next
 
 		' Initialize variables.
 		s_curr_employee = ""
@@ -1810,6 +1824,9 @@ Public Class Form1
 								' plan codes. The run then stops before any filing is written.
 								If (Not oEmp.s_plan_code01 = "") And (Not oEmp.s_plan_code02 = "") And i_CompTypeNbr = 0 Then
 									MessageBox.Show("More that 4 plans per employee is not supported. See employee: " + s_emp_id)
+									oEmpFile.Close()
+									oSQLReader.Close()
+									oSQLConnection.Close()
 									Exit Sub
 
 								End If
@@ -1891,10 +1908,13 @@ Public Class Form1
 		End While
 
 		' IMRF monthly record for last employee.
-		oEmp = ht.Item(s_curr_employee)
-		' The control break never fires for the final employee, so that employee's running basis
-		' is stored here.
-		oEmp.m_basis = d_employee_total_basis
+		' With no row of a loaded employee there is no record to store the basis on.
+		If ht.ContainsKey(s_curr_employee) Then
+			oEmp = ht.Item(s_curr_employee)
+			' The control break never fires for the final employee, so that employee's running basis
+			' is stored here.
+			oEmp.m_basis = d_employee_total_basis
+		End If
 
 		' Reset running variables
 		d_employee_total_basis = 0
@@ -1903,112 +1923,115 @@ Public Class Form1
 		' Set current employee
 		s_curr_employee = s_emp_id
 
-		' Set values on IMRF Employee object.
-		oEmp = ht.Item(s_emp_id)
-		oEmp.i_report_month = i_report_month
-		oEmp.i_report_year = i_report_year
+		' Skipped when the FE button did not load the last row's employee; the loop showed its message.
+		If ht.ContainsKey(s_emp_id) Then
+			' Set values on IMRF Employee object.
+			oEmp = ht.Item(s_emp_id)
+			oEmp.i_report_month = i_report_month
+			oEmp.i_report_year = i_report_year
 
-		oEmp.s_member_name = s_member_name
+			oEmp.s_member_name = s_member_name
 
-		oEmp.s_member_gender = s_member_gender
+			oEmp.s_member_gender = s_member_gender
 
-		Select Case s_RECORDTYPE
-			Case 3
-				' deds
-				If ht_FEDeductions.ContainsKey(s_COMPNAME) Then
+			Select Case s_RECORDTYPE
+				Case 3
+					' deds
+					If ht_FEDeductions.ContainsKey(s_COMPNAME) Then
 
-					d_employee_ded_amt = s_AMOUNT
-					If s_plan_code.Length > 0 Then
+						d_employee_ded_amt = s_AMOUNT
+						If s_plan_code.Length > 0 Then
 
-						i_CompTypeNbr = 0
+							i_CompTypeNbr = 0
 
-						If oEmp.s_plan_code01 = s_plan_code Then
-							i_CompTypeNbr = 1
+							If oEmp.s_plan_code01 = s_plan_code Then
+								i_CompTypeNbr = 1
+							End If
+							If oEmp.s_plan_code02 = s_plan_code Then
+								i_CompTypeNbr = 2
+							End If
+							If oEmp.s_plan_code03 = s_plan_code Then
+								i_CompTypeNbr = 3
+							End If
+							If oEmp.s_plan_code04 = s_plan_code Then
+								i_CompTypeNbr = 4
+							End If
+
+
+							' Add an Exception if more than four plans per employee are specified.
+							If i_CompTypeNbr = 0 And oEmp.s_plan_code01 = "" Then
+								oEmp.s_plan_code01 = s_plan_code
+								i_CompTypeNbr = 1
+
+							End If
+
+							If i_CompTypeNbr = 0 And oEmp.s_plan_code02 = "" Then
+								oEmp.s_plan_code02 = s_plan_code
+								i_CompTypeNbr = 2
+
+							End If
+
+
+							If i_CompTypeNbr = 0 And oEmp.s_plan_code03 = "" Then
+								oEmp.s_plan_code03 = s_plan_code
+								i_CompTypeNbr = 3
+
+							End If
+
+							If i_CompTypeNbr = 0 And oEmp.s_plan_code04 = "" Then
+								oEmp.s_plan_code04 = s_plan_code
+								i_CompTypeNbr = 4
+
+							End If
+
+
+							If (Not oEmp.s_plan_code01 = "") And (Not oEmp.s_plan_code02 = "") And (Not oEmp.s_plan_code03 = "") And (Not oEmp.s_plan_code04 = "") And i_CompTypeNbr = 0 Then
+								MessageBox.Show("More that 4 plans per employee is not supported. See employee: " + s_emp_id)
+								Exit Sub
+
+							End If
+
+
+							' Add employee total basis to total basis.
+							Select Case i_CompTypeNbr
+								Case 1
+									d_employee_total_basis = d_employee_total_basis + s_GROSSPAY
+									oEmp.m_deduction01 = oEmp.m_deduction01 + d_employee_ded_amt
+								Case 2
+									oEmp.m_deduction02 = oEmp.m_deduction02 + d_employee_ded_amt
+
+								Case 3
+									oEmp.m_deduction03 = oEmp.m_deduction03 + d_employee_ded_amt
+								Case 4
+									oEmp.m_deduction04 = oEmp.m_deduction04 + d_employee_ded_amt
+
+							End Select
+
 						End If
-						If oEmp.s_plan_code02 = s_plan_code Then
-							i_CompTypeNbr = 2
-						End If
-						If oEmp.s_plan_code03 = s_plan_code Then
-							i_CompTypeNbr = 3
-						End If
-						If oEmp.s_plan_code04 = s_plan_code Then
-							i_CompTypeNbr = 4
-						End If
 
-
-						' Add an Exception if more than four plans per employee are specified.
-						If i_CompTypeNbr = 0 And oEmp.s_plan_code01 = "" Then
-							oEmp.s_plan_code01 = s_plan_code
-							i_CompTypeNbr = 1
-
-						End If
-
-						If i_CompTypeNbr = 0 And oEmp.s_plan_code02 = "" Then
-							oEmp.s_plan_code02 = s_plan_code
-							i_CompTypeNbr = 2
-
-						End If
-
-
-						If i_CompTypeNbr = 0 And oEmp.s_plan_code03 = "" Then
-							oEmp.s_plan_code03 = s_plan_code
-							i_CompTypeNbr = 3
-
-						End If
-
-						If i_CompTypeNbr = 0 And oEmp.s_plan_code04 = "" Then
-							oEmp.s_plan_code04 = s_plan_code
-							i_CompTypeNbr = 4
-
-						End If
-
-
-						If (Not oEmp.s_plan_code01 = "") And (Not oEmp.s_plan_code02 = "") And (Not oEmp.s_plan_code03 = "") And (Not oEmp.s_plan_code04 = "") And i_CompTypeNbr = 0 Then
-							MessageBox.Show("More that 4 plans per employee is not supported. See employee: " + s_emp_id)
-							Exit Sub
-
-						End If
-
-
-						' Add employee total basis to total basis.
-						Select Case i_CompTypeNbr
-							Case 1
-								d_employee_total_basis = d_employee_total_basis + s_GROSSPAY
-								oEmp.m_deduction01 = oEmp.m_deduction01 + d_employee_ded_amt
-							Case 2
-								oEmp.m_deduction02 = oEmp.m_deduction02 + d_employee_ded_amt
-
-							Case 3
-								oEmp.m_deduction03 = oEmp.m_deduction03 + d_employee_ded_amt
-							Case 4
-								oEmp.m_deduction04 = oEmp.m_deduction04 + d_employee_ded_amt
-
-						End Select
+					Else
+						d_employee_total_basis = d_employee_total_basis - s_AMOUNT
 
 					End If
 
-				Else
-					d_employee_total_basis = d_employee_total_basis - s_AMOUNT
-
-				End If
-
-			Case 2
-				' Compensation Type when deduction taken.
+				Case 2
+					' Compensation Type when deduction taken.
 
 
-				' Only remove from basis for short works benefits
-				If ht_OverTimes.ContainsKey(s_COMPNAME) AndAlso (oEmp.s_plan_code01 = "SL03" Or oEmp.s_plan_code02 = "SL03") Then
-					d_employee_total_basis = d_employee_total_basis - s_AMOUNT
+					' Only remove from basis for short works benefits
+					If ht_OverTimes.ContainsKey(s_COMPNAME) AndAlso (oEmp.s_plan_code01 = "SL03" Or oEmp.s_plan_code02 = "SL03") Then
+						d_employee_total_basis = d_employee_total_basis - s_AMOUNT
 
-				End If
+					End If
 
-				If ht_PayExclusions.ContainsKey(s_COMPNAME) Then
-					d_employee_total_basis = d_employee_total_basis - s_AMOUNT
-					s_AMOUNT = 0
+					If ht_PayExclusions.ContainsKey(s_COMPNAME) Then
+						d_employee_total_basis = d_employee_total_basis - s_AMOUNT
+						s_AMOUNT = 0
 
-				End If
+					End If
 
-		End Select
+			End Select
+		End If
 
 		' Close original data sets
 		oEmpFile.Close()
@@ -2031,8 +2054,8 @@ Public Class Form1
 			de = deNum.Current
 			o_TempEmp = de.Value
 			' Only a record with a nonzero slot 1 or slot 2 contribution starts a merge. Records
-			' holding the 999999999 fallback all share one SSN, so they are compared with each
-			' other too.
+			' holding the 999999999 fallback share it without being one person, so they are not
+			' merged.
 			If Not o_TempEmp.m_deduction01 = 0 Or Not o_TempEmp.m_deduction02 = 0 Then
 				Dim deNum1 As IDictionaryEnumerator = ht.GetEnumerator()
 				Dim de1 As DictionaryEntry
@@ -2044,7 +2067,7 @@ Public Class Form1
 					' Both bases must be nonzero, so a record already folded into another is not
 					' merged again. In the plan checks below, Nothing also equals "", so the tests
 					' reject both blank and unset codes.
-					If o_TempEmp.s_member_ssn = o_CompareEmp.s_member_ssn And Not o_TempEmp.s_emp_id = o_CompareEmp.s_emp_id And Not o_CompareEmp.m_basis = 0 And Not o_TempEmp.m_basis = 0 Then
+					If o_TempEmp.s_member_ssn = o_CompareEmp.s_member_ssn And Not o_TempEmp.s_member_ssn = "999999999" And Not o_TempEmp.s_emp_id = o_CompareEmp.s_emp_id And Not o_CompareEmp.m_basis = 0 And Not o_TempEmp.m_basis = 0 Then
 						' Compare Plan Codes
 						If o_TempEmp.s_plan_code01 = o_CompareEmp.s_plan_code01 And Not o_TempEmp.s_plan_code01 = Nothing And Not o_CompareEmp.s_plan_code01 = Nothing Then
 							o_TempEmp.m_deduction01 = o_TempEmp.m_deduction01 + o_CompareEmp.m_deduction01

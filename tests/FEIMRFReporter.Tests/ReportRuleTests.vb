@@ -108,15 +108,48 @@ Public Class ReportRuleTests
     End Sub
 
     <Fact>
-    Public Sub AnEmployeeWithNoSSNIsCountedAndFiledUnder999999999()
-        FEEmployees("A001,", "B002,444-55-6666")
+    Public Sub EmployeesWithNoSSNAreCountedAndEachFiledUnder999999999()
+        FEEmployees("A001,", "B002,444-55-6666", "C003,")
         db.Pay("A001", "2020-12-11", 2000, "IMRF", 3, 145)
+        db.Pay("C003", "2020-12-11", 1000, "IMRF", 3, 72.5D)
 
         Assert.Empty(LoadFromFE())
-        Assert.Equal("2 employee(s) retrieved from FE. 1 have no SSN.", Main.toolStripStatusLabel.Text)
+        Assert.Equal("3 employee(s) retrieved from FE. 2 have no SSN.", Main.toolStripStatusLabel.Text)
         Report(#12/31/2020#)
 
-        Assert.Equal({"2000", "145"}, FilingRow("999999999", "RG01"))
+        Dim rows = Filing().Select(Function(r) String.Join(",", r(3), r(6), r(7), r(8))).OrderBy(Function(r) r).ToArray()
+        Assert.Equal({"999999999,RG01,1000,72.5", "999999999,RG01,2000,145"}, rows)
+    End Sub
+
+    <Fact>
+    Public Sub RowsOfEmployeesTheFELoadDidNotGiveAreShownAndLeftOutOfTheFiling()
+        FEEmployees("A001,111-22-3333")
+        db.Pay("A001", "2020-12-11", 2000, "IMRF", 3, 145)
+        db.Pay("Z999", "2020-12-11", 1000, "IMRF", 3, 72.5D)
+
+        Assert.Equal({"Unable to retrieve FE IMRF for employee: A001", "Unable to retrieve FE IMRF for employee: Z999"}, Report(#12/31/2020#))
+        Assert.Empty(Filing())
+        LoadFromFE()
+        Assert.Equal({"Unable to retrieve FE IMRF for employee: Z999"}, Report(#12/31/2020#))
+
+        Assert.Equal("Task Complete.", Main.toolStripStatusLabel.Text)
+        Assert.Equal({"2000", "145"}, FilingRow("111223333", "RG01"))
+    End Sub
+
+    <Fact>
+    Public Sub ASecondRunInOneSessionFilesOnlyItsOwnMonth()
+        FEEmployees("A001,111-22-3333", "B002,444-55-6666")
+        db.Pay("A001", "2020-11-13", 1000, "IMRF", 3, 72.5D)
+        db.Pay("B002", "2020-11-13", 1500, "IMRF", 3, 108.75D)
+        db.Pay("A001", "2020-12-11", 2000, "IMRF", 3, 145)
+        LoadFromFE()
+        Report(#11/30/2020#)
+        Array.ForEach(OutputFiles(), AddressOf File.Delete)
+
+        Report(#12/31/2020#)
+
+        Assert.Equal({"2000", "145"}, FilingRow("111223333", "RG01"))
+        Assert.Single(Filing())
     End Sub
 
     <Fact>
