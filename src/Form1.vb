@@ -46,7 +46,7 @@ Public Class Form1
 		End Try
 
 		Dim record_count As Integer
-		Dim empcnt As Integer
+		Dim no_ssn_count As Integer
 
 		' Retrieve the employees through the session that the Init above opened.
 		If b_Initialized Then
@@ -58,18 +58,18 @@ Public Class Form1
 
 			ht.Clear()
 
-			empcnt = 0
+			no_ssn_count = 0
 
 			For Each oEmp In oEmps
 
 				s_emp_id = oEmp.Fields(PYDotNetAPI.EPYEMPLOYEESFields.PYEMPLOYEES_fld_USERDEFINEDID)
 				' If reading the SSN field or stripping its dashes throws, 999999999 is stored
-				' instead and counted in empcnt.
+				' instead and counted in no_ssn_count.
 				Try
 					s_emp_ssn = oEmp.Fields(PYDotNetAPI.EPYEMPLOYEESFields.PYEMPLOYEES_fld_EMPLOYEESSN).Replace("-", "")
 				Catch
 					s_emp_ssn = "999999999"
-					empcnt = empcnt + 1
+					no_ssn_count = no_ssn_count + 1
 				End Try
 
 
@@ -101,8 +101,7 @@ Public Class Form1
 
 		Me.Cursor = Cursors.Arrow
 
-		' empcnt counts only the employees that got the fallback SSN.
-		toolStripStatusLabel.Text = record_count & " employee(s) retrieved from FE. " & empcnt & " have no SSN."
+		toolStripStatusLabel.Text = record_count & " employee(s) retrieved from FE. " & no_ssn_count & " have no SSN."
 
 		If record_count = 0 Then
 			MessageBox.Show("NO employees were retrieved from FE.")
