@@ -1059,7 +1059,7 @@ Public Class Form1
 
 		' Dictionary to hold deductions
 		Dim ht_FEDeductions As New Hashtable
-		Dim ht_ShortWorks As New Hashtable
+		Dim ht_AllDeductions As New Hashtable
 		Dim ht_OverTimes As New Hashtable
 		Dim ht_PayExclusions As New Hashtable
 
@@ -1262,131 +1262,131 @@ Public Class Form1
 			Exit Sub
 		End Try
 
-		' Load the has table ht_ShortWorks with short works benefit types.
+		' Load the hash table ht_AllDeductions with every deduction named in Setup.
 
 		' test for duplications in IMRF deductions
 		Try
 			' Every non-empty Deduct slot, whatever its Attr. This both rejects repeated names and
 			' supplies the query's IN list.
 			If Len(My.Settings.Deduct01) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct01, My.Settings.Deduct01)
+				ht_AllDeductions.Add(My.Settings.Deduct01, My.Settings.Deduct01)
 			End If
 			If Len(My.Settings.Deduct02) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct02, My.Settings.Deduct02)
+				ht_AllDeductions.Add(My.Settings.Deduct02, My.Settings.Deduct02)
 			End If
 			If Len(My.Settings.Deduct03) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct03, My.Settings.Deduct03)
+				ht_AllDeductions.Add(My.Settings.Deduct03, My.Settings.Deduct03)
 			End If
 			If Len(My.Settings.Deduct04) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct04, My.Settings.Deduct04)
+				ht_AllDeductions.Add(My.Settings.Deduct04, My.Settings.Deduct04)
 			End If
 			If Len(My.Settings.Deduct05) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct05, My.Settings.Deduct05)
+				ht_AllDeductions.Add(My.Settings.Deduct05, My.Settings.Deduct05)
 			End If
 			If Len(My.Settings.Deduct06) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct06, My.Settings.Deduct06)
+				ht_AllDeductions.Add(My.Settings.Deduct06, My.Settings.Deduct06)
 			End If
 			If Len(My.Settings.Deduct07) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct07, My.Settings.Deduct07)
+				ht_AllDeductions.Add(My.Settings.Deduct07, My.Settings.Deduct07)
 			End If
 			If Len(My.Settings.Deduct08) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct08, My.Settings.Deduct08)
+				ht_AllDeductions.Add(My.Settings.Deduct08, My.Settings.Deduct08)
 			End If
 			If Len(My.Settings.Deduct09) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct09, My.Settings.Deduct09)
+				ht_AllDeductions.Add(My.Settings.Deduct09, My.Settings.Deduct09)
 			End If
 			If Len(My.Settings.Deduct10) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct10, My.Settings.Deduct10)
+				ht_AllDeductions.Add(My.Settings.Deduct10, My.Settings.Deduct10)
 			End If
 			If Len(My.Settings.Deduct11) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct11, My.Settings.Deduct11)
+				ht_AllDeductions.Add(My.Settings.Deduct11, My.Settings.Deduct11)
 			End If
 			If Len(My.Settings.Deduct12) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct12, My.Settings.Deduct12)
+				ht_AllDeductions.Add(My.Settings.Deduct12, My.Settings.Deduct12)
 			End If
 			If Len(My.Settings.Deduct13) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct13, My.Settings.Deduct13)
+				ht_AllDeductions.Add(My.Settings.Deduct13, My.Settings.Deduct13)
 			End If
 			If Len(My.Settings.Deduct14) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct14, My.Settings.Deduct14)
+				ht_AllDeductions.Add(My.Settings.Deduct14, My.Settings.Deduct14)
 			End If
 			If Len(My.Settings.Deduct15) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct15, My.Settings.Deduct15)
+				ht_AllDeductions.Add(My.Settings.Deduct15, My.Settings.Deduct15)
 			End If
 			If Len(My.Settings.Deduct16) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct16, My.Settings.Deduct16)
+				ht_AllDeductions.Add(My.Settings.Deduct16, My.Settings.Deduct16)
 			End If
 			If Len(My.Settings.Deduct17) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct17, My.Settings.Deduct17)
+				ht_AllDeductions.Add(My.Settings.Deduct17, My.Settings.Deduct17)
 			End If
 			If Len(My.Settings.Deduct18) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct18, My.Settings.Deduct18)
+				ht_AllDeductions.Add(My.Settings.Deduct18, My.Settings.Deduct18)
 			End If
 			If Len(My.Settings.Deduct19) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct19, My.Settings.Deduct19)
+				ht_AllDeductions.Add(My.Settings.Deduct19, My.Settings.Deduct19)
 			End If
 			If Len(My.Settings.Deduct20) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct20, My.Settings.Deduct20)
+				ht_AllDeductions.Add(My.Settings.Deduct20, My.Settings.Deduct20)
 			End If
 			If Len(My.Settings.Deduct21) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct21, My.Settings.Deduct21)
+				ht_AllDeductions.Add(My.Settings.Deduct21, My.Settings.Deduct21)
 			End If
 			If Len(My.Settings.Deduct22) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct22, My.Settings.Deduct22)
+				ht_AllDeductions.Add(My.Settings.Deduct22, My.Settings.Deduct22)
 			End If
 			If Len(My.Settings.Deduct23) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct23, My.Settings.Deduct23)
+				ht_AllDeductions.Add(My.Settings.Deduct23, My.Settings.Deduct23)
 			End If
 			If Len(My.Settings.Deduct24) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct24, My.Settings.Deduct24)
+				ht_AllDeductions.Add(My.Settings.Deduct24, My.Settings.Deduct24)
 			End If
 			If Len(My.Settings.Deduct25) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct25, My.Settings.Deduct25)
+				ht_AllDeductions.Add(My.Settings.Deduct25, My.Settings.Deduct25)
 			End If
 			If Len(My.Settings.Deduct26) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct26, My.Settings.Deduct26)
+				ht_AllDeductions.Add(My.Settings.Deduct26, My.Settings.Deduct26)
 			End If
 			If Len(My.Settings.Deduct27) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct27, My.Settings.Deduct27)
+				ht_AllDeductions.Add(My.Settings.Deduct27, My.Settings.Deduct27)
 			End If
 			If Len(My.Settings.Deduct28) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct28, My.Settings.Deduct28)
+				ht_AllDeductions.Add(My.Settings.Deduct28, My.Settings.Deduct28)
 			End If
 			If Len(My.Settings.Deduct29) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct29, My.Settings.Deduct29)
+				ht_AllDeductions.Add(My.Settings.Deduct29, My.Settings.Deduct29)
 			End If
 			If Len(My.Settings.Deduct30) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct30, My.Settings.Deduct30)
+				ht_AllDeductions.Add(My.Settings.Deduct30, My.Settings.Deduct30)
 			End If
 			If Len(My.Settings.Deduct31) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct31, My.Settings.Deduct31)
+				ht_AllDeductions.Add(My.Settings.Deduct31, My.Settings.Deduct31)
 			End If
 			If Len(My.Settings.Deduct32) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct32, My.Settings.Deduct32)
+				ht_AllDeductions.Add(My.Settings.Deduct32, My.Settings.Deduct32)
 			End If
 			If Len(My.Settings.Deduct33) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct33, My.Settings.Deduct33)
+				ht_AllDeductions.Add(My.Settings.Deduct33, My.Settings.Deduct33)
 			End If
 			If Len(My.Settings.Deduct34) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct34, My.Settings.Deduct34)
+				ht_AllDeductions.Add(My.Settings.Deduct34, My.Settings.Deduct34)
 			End If
 			If Len(My.Settings.Deduct35) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct35, My.Settings.Deduct35)
+				ht_AllDeductions.Add(My.Settings.Deduct35, My.Settings.Deduct35)
 			End If
 			If Len(My.Settings.Deduct36) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct36, My.Settings.Deduct36)
+				ht_AllDeductions.Add(My.Settings.Deduct36, My.Settings.Deduct36)
 			End If
 			If Len(My.Settings.Deduct37) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct37, My.Settings.Deduct37)
+				ht_AllDeductions.Add(My.Settings.Deduct37, My.Settings.Deduct37)
 			End If
 			If Len(My.Settings.Deduct38) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct38, My.Settings.Deduct38)
+				ht_AllDeductions.Add(My.Settings.Deduct38, My.Settings.Deduct38)
 			End If
 			If Len(My.Settings.Deduct39) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct39, My.Settings.Deduct39)
+				ht_AllDeductions.Add(My.Settings.Deduct39, My.Settings.Deduct39)
 			End If
 			If Len(My.Settings.Deduct40) > 0 Then
-				ht_ShortWorks.Add(My.Settings.Deduct40, My.Settings.Deduct40)
+				ht_AllDeductions.Add(My.Settings.Deduct40, My.Settings.Deduct40)
 			End If
 		Catch
 			MessageBox.Show("There is a duplication in the IMRF deduction in Setup.")
@@ -1575,11 +1575,11 @@ Public Class Form1
 		' Pass each deduction item to the query as a parameter.
 		Dim s_DeductParams As String = ""
 		Dim i_ParamNbr As Integer = 0
-		' The IN list is built from ht_ShortWorks, which holds every non-empty Deduct slot,
+		' The IN list is built from ht_AllDeductions, which holds every non-empty Deduct slot,
 		' including those whose Attr is NONE. So NONE items are still fetched and handled by the
 		' Else branch of the type 3 case. Each name goes in as its own parameter; two items give
 		' "@Deduct0,@Deduct1".
-		For Each s_DeductName As Object In ht_ShortWorks.Keys
+		For Each s_DeductName As Object In ht_AllDeductions.Keys
 			If i_ParamNbr > 0 Then
 				s_DeductParams = s_DeductParams & ","
 			End If
