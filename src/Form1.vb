@@ -1071,8 +1071,6 @@ Public Class Form1
 		Dim xlSheet As Microsoft.Office.Interop.Excel.Worksheet
 		Dim missing As Object
 
-		Dim f_UseSQLAuthentication As Boolean = True
-
 
 		' BuildDeductionList is used here only to require at least one Deduct slot. The query gets
 		' its names as parameters instead.
@@ -1555,7 +1553,7 @@ Public Class Form1
 			If b_UseSQLAuthentication = False Then
 				s_ConnectString = "Initial Catalog=" & My.Settings.Database & ";" & "Data Source=" & My.Settings.DatabaseInstance & ";" & "Integrated Security=SSPI;Connection Timeout=75;"
 
-			ElseIf b_UseSQLAuthentication = f_UseSQLAuthentication Then
+			ElseIf b_UseSQLAuthentication = True Then
 				s_ConnectString = "Initial Catalog=" & My.Settings.Database & ";" & "Data Source=" & My.Settings.DatabaseInstance & ";" & "Uid=" & My.Settings.SQLUserName & ";" & "Pwd=" & My.Settings.SQLUserPassword & "; " & "Connection Timeout=75;"
 			End If
 
